@@ -18,7 +18,7 @@ Public Class Form_Main
         VB.Randomize()
     End Sub
     Private Function RND_char() As String
-        Dim ListaChar() As Char = {"a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "o", "p", "q", "r", "s", "t", "u", "v", "w", "x", "y", "z"}
+        Dim ListaChar() As Char = {"a", "b", "c", "d", "e", "f", "g", "h", "i", "j", "k", "l", "m", "n", "o", "p", "q", "r", "s", "t", "u", "v", "w", "x", "y", "z"}
         ' Rnd() is in [0, 1), so this index is always 0 to Length - 1.
         Return ListaChar(VB.Int((ListaChar.Length) * Rnd() + 1) - 1)
     End Function
