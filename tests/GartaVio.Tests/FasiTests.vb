@@ -3,8 +3,7 @@ Imports System.IO
 Public Class FasiTests
     <Fact>
     Public Sub Fase1SceglieLaDestinazioneSoloConOK()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Rispondi(Sub() f.Btn_Sfoglia.PerformClick())
             Assert.Equal("", f.Label_Destinazione.Text)
             Assert.False(f.btn_start.Enabled)
@@ -14,39 +13,30 @@ Public Class FasiTests
             Assert.Equal("Destinazione scelta: """ & cartella & "\""", f.Label_Destinazione.Text)
             Assert.True(f.btn_start.Enabled)
             Assert.Equal(1, f.TabControl1.SelectedIndex)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Fase2TogieICaratteriVietatiDalNome()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             f.TXT_NomeCartella.Text = "a/b\c:d*e?f""g<h>i|j @COUNT@"
             Assert.Equal("abcdefghij @COUNT@", f.TXT_NomeCartella.Text)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Fase3TieneLUltimoNumeroAlmenoPariAlPrimo()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             f.Numeric_StartDir.Value = 700
             Assert.Equal(700, f.Numeric_EndDir.Value)
             f.Numeric_EndDir.Value = 650
             Assert.Equal(700, f.Numeric_EndDir.Value)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Fase4CreaUnaCartellaPerNumeroEPoiFinito()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Dim cartella = ScegliDestinazione(f)
             f.TXT_NomeCartella.Text = "C@COUNT@ @09@@09@@09@@09@"
             f.Numeric_EndDir.Value = 5
@@ -64,15 +54,12 @@ Public Class FasiTests
             Assert.False(f.Btn_Stop.Enabled)
             Assert.Equal(1.0, f.Opacity)
             Assert.Equal("Cambia Destinazione", f.Btn_Sfoglia.Text)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub Fase4SenzaCOUNTAvvisaENonCreaNulla()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Dim cartella = ScegliDestinazione(f)
             f.TXT_NomeCartella.Text = "Senza contatore"
             f.TabControl1.SelectedIndex = 3
@@ -80,15 +67,12 @@ Public Class FasiTests
             Assert.StartsWith("@COUNT@ nel Nome Cartella è obbligatorio", avviso)
             Assert.Equal(1, f.TabControl1.SelectedIndex)
             Assert.Empty(Directory.GetDirectories(cartella))
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub StopInterrompeLaCreazioneTraUnGruppoELAltro()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Dim cartella = ScegliDestinazione(f)
             f.TabControl1.SelectedIndex = 3
             f.btn_start.PerformClick()
@@ -99,8 +83,6 @@ Public Class FasiTests
             Assert.StartsWith("Creazione interrotta!", avviso)
             Assert.Equal(0, f.TabControl1.SelectedIndex)
             Assert.Equal(10, Directory.GetDirectories(cartella).Length)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 End Class

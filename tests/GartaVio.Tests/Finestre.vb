@@ -9,13 +9,19 @@ Imports System.Reflection
 Friend Module Finestre
     Private Const Privato As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Function ApriMain() As Form_Main
+    ''' <summary>Apre la finestra principale con OnCreateMainForm, esegue prova e chiude le finestre.</summary>
+    Sub ConMain(prova As Action(Of Form_Main))
         GetType(My.MyApplication).GetMethod("OnCreateMainForm", Privato).Invoke(My.Application, Nothing)
         Dim f As Form_Main = GetType(My.MyApplication).GetProperty("MainForm", Privato).GetValue(My.Application)
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
+        Try
+            f.Show()
+            Application.DoEvents()
+            prova(f)
+        Finally
+            My.Forms.Form_Opzioni = Nothing
+            f.Dispose()
+        End Try
+    End Sub
 
     ''' <summary>Fase 1: sceglie una cartella nuova nella finestra di dialogo e la rende.</summary>
     Function ScegliDestinazione(f As Form_Main) As String

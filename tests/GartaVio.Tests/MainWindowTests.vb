@@ -3,8 +3,7 @@ Imports System.ComponentModel
 Public Class MainWindowTests
     <Fact>
     Public Sub LaFinestraPrincipaleHaTitoloFasiTestoEIcona()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Assert.Equal("GartaVio 2012", f.Text)
             Assert.Equal({"Fase 1 -Destinazione", "Fase 2 - Nome cartella", "Fase 3 - Quantità", "Fase 4 - START"},
                          f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
@@ -12,8 +11,6 @@ Public Class MainWindowTests
             Assert.Contains("@COUNT@", testo)
             Assert.Equal(testo, f.TabPage3.Controls("Label5").Text)
             Assert.NotNull(f.Icon)
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 End Class

@@ -8,8 +8,7 @@ Public Class RegoleTests
 
     <Fact>
     Public Sub FilterTagsSostituisceOgniTagUnaVoltaPerVolta()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Assert.Matches("^7-[0-9]-[a-z]-[A-Z]-[!£$%&()=@#_-]-[0-9a-zA-Z!£$%&()=@#_-]-7$", Filtra(f, "@COUNT@-@09@-@az@-@AZ@-@$@-@LOL@-@COUNT@", 7))
             Dim minuscole = Filtra(f, String.Concat(Enumerable.Repeat("@az@", 3000)), 1)
             Assert.Equal("abcdefghijklmnopqrstuvwxyz", String.Concat(minuscole.Distinct().OrderBy(Function(c) c)))
@@ -19,15 +18,12 @@ Public Class RegoleTests
             Assert.Equal(12, Filtra(f, String.Concat(Enumerable.Repeat("@$@", 1000)), 1).Distinct().Count())
             Dim misti = Filtra(f, String.Concat(Enumerable.Repeat("@LOL@", 1000)), 1)
             Assert.True(misti.Any(AddressOf Char.IsDigit) And misti.Any(AddressOf Char.IsLower) And misti.Any(AddressOf Char.IsUpper) And misti.Any(Function(c) Not Char.IsLetterOrDigit(c)))
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub ToolMkdirCreaAGruppiDiDieciSenzaBuchiNeRipetizioni()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             Dim cartella = ScegliDestinazione(f)
             f.TXT_NomeCartella.Text = "@COUNT@ @09@@09@@09@@09@@09@"
             f.Numeric_EndDir.Value = 25
@@ -43,8 +39,6 @@ Public Class RegoleTests
             Assert.Equal({"11:10", "21:20", "25:25"}, gruppi)
             Dim numeri = Directory.GetDirectories(cartella).Select(Function(d) CInt(Path.GetFileName(d).Split(" "c)(0)))
             Assert.Equal(Enumerable.Range(1, 25), numeri.OrderBy(Function(n) n))
-        Finally
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 End Class

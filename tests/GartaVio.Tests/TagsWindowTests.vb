@@ -1,8 +1,7 @@
 Public Class TagsWindowTests
     <Fact>
     Public Sub AltriTAGsApreLaFinestraDeiTagAccantoEDopoLaChiusura()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             f.TabControl1.SelectedIndex = 1
             f.Btn_ScopriTAGs.PerformClick()
             Dim tags = My.Forms.Form_Opzioni
@@ -15,23 +14,16 @@ Public Class TagsWindowTests
             tags.Close()
             f.Btn_ScopriTAGs.PerformClick()
             Assert.True(My.Forms.Form_Opzioni.Visible)
-        Finally
-            My.Forms.Form_Opzioni.Dispose()
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub AntiSgamoCambiaLOpacitaDelleDueFinestre()
-        Dim f = ApriMain()
-        Try
+        ConMain(Sub(f)
             f.TrackBar_opacity.Value = 40
             GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TrackBar_opacity, {EventArgs.Empty})
             Assert.Equal(0.4, f.Opacity, 2)
             Assert.Equal(0.4, My.Forms.Form_Opzioni.Opacity, 2)
-        Finally
-            My.Forms.Form_Opzioni.Dispose()
-            f.Dispose()
-        End Try
+        End Sub)
     End Sub
 End Class
