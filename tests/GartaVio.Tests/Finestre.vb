@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' modali (MsgBox, scelta della cartella) date da un Timer, come farebbe una persona.
 ''' </summary>
 Friend Module Finestre
-    Private Const Privato As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Friend Const Privato As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     ''' <summary>Apre la finestra principale con OnCreateMainForm, esegue prova e chiude le finestre.</summary>
     Sub ConMain(prova As Action(Of Form_Main))

@@ -1,9 +1,8 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class RegoleTests
     Private Shared Function Filtra(f As Form_Main, nome As String, contatore As Integer) As String
-        Return GetType(Form_Main).GetMethod("FilterTags", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {nome, contatore})
+        Return GetType(Form_Main).GetMethod("FilterTags", Privato).Invoke(f, {nome, contatore})
     End Function
 
     <Fact>

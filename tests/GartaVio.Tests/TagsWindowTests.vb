@@ -21,7 +21,7 @@ Public Class TagsWindowTests
     Public Sub AntiSgamoCambiaLOpacitaDelleDueFinestre()
         ConMain(Sub(f)
             f.TrackBar_opacity.Value = 40
-            GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TrackBar_opacity, {EventArgs.Empty})
+            GetType(TrackBar).GetMethod("OnScroll", Privato).Invoke(f.TrackBar_opacity, {EventArgs.Empty})
             Assert.Equal(0.4, f.Opacity, 2)
             Assert.Equal(0.4, My.Forms.Form_Opzioni.Opacity, 2)
         End Sub)
