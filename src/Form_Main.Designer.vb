@@ -24,13 +24,13 @@ Partial Class Form_Main
     Private Sub InitializeComponent()
     Me.components = New System.ComponentModel.Container
     Dim GroupBox3 As System.Windows.Forms.GroupBox
-    Dim Label5 As System.Windows.Forms.Label
     Dim Label1 As System.Windows.Forms.Label
+    Dim Label4 As System.Windows.Forms.Label
     Dim Label8 As System.Windows.Forms.Label
     Dim Label6 As System.Windows.Forms.Label
-    Dim Label4 As System.Windows.Forms.Label
+    Dim Label5 As System.Windows.Forms.Label
     Dim Label3 As System.Windows.Forms.Label
-    Dim GroupBox2 As System.Windows.Forms.GroupBox
+    Dim GroupBox1 As System.Windows.Forms.GroupBox
     Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_Main))
     Me.TrackBar_opacity = New System.Windows.Forms.TrackBar
     Me.Label_Contatore = New System.Windows.Forms.Label
@@ -55,17 +55,17 @@ Partial Class Form_Main
     Me.Label9 = New System.Windows.Forms.Label
     Me.Label10 = New System.Windows.Forms.Label
     Me.Label7 = New System.Windows.Forms.Label
-    Label5 = New System.Windows.Forms.Label
     Label1 = New System.Windows.Forms.Label
+    Label4 = New System.Windows.Forms.Label
     Label8 = New System.Windows.Forms.Label
     Label6 = New System.Windows.Forms.Label
-    Label4 = New System.Windows.Forms.Label
+    Label5 = New System.Windows.Forms.Label
     Label3 = New System.Windows.Forms.Label
     GroupBox3 = New System.Windows.Forms.GroupBox
-    GroupBox2 = New System.Windows.Forms.GroupBox
+    GroupBox1 = New System.Windows.Forms.GroupBox
     GroupBox3.SuspendLayout()
     CType(Me.TrackBar_opacity, System.ComponentModel.ISupportInitialize).BeginInit()
-    GroupBox2.SuspendLayout()
+    GroupBox1.SuspendLayout()
     Me.TabControl1.SuspendLayout()
     Me.TabPage1.SuspendLayout()
     Me.TabPage2.SuspendLayout()
@@ -75,23 +75,23 @@ Partial Class Form_Main
     Me.TabPage4.SuspendLayout()
     Me.SuspendLayout()
     '
-    'Label5
-    '
-    Label5.Dock = System.Windows.Forms.DockStyle.Bottom
-    Label5.Location = New System.Drawing.Point(3, 87)
-    Label5.Name = "Label1"
-    Label5.Size = New System.Drawing.Size(618, 16)
-    Label5.TabIndex = 9
-    Label5.Text = "Scegli la Destinazione e passa alla Fase 2."
-    '
     'Label1
     '
     Label1.Dock = System.Windows.Forms.DockStyle.Bottom
-    Label1.Location = New System.Drawing.Point(3, 84)
-    Label1.Name = "Label4"
-    Label1.Size = New System.Drawing.Size(618, 19)
-    Label1.TabIndex = 1
-    Label1.Text = "Scegli il Nome cartella e passa alla Fase 3."
+    Label1.Location = New System.Drawing.Point(3, 87)
+    Label1.Name = "Label1"
+    Label1.Size = New System.Drawing.Size(618, 16)
+    Label1.TabIndex = 9
+    Label1.Text = "Scegli la Destinazione e passa alla Fase 2."
+    '
+    'Label4
+    '
+    Label4.Dock = System.Windows.Forms.DockStyle.Bottom
+    Label4.Location = New System.Drawing.Point(3, 84)
+    Label4.Name = "Label4"
+    Label4.Size = New System.Drawing.Size(618, 19)
+    Label4.TabIndex = 1
+    Label4.Text = "Scegli il Nome cartella e passa alla Fase 3."
     '
     'Label8
     '
@@ -111,14 +111,14 @@ Partial Class Form_Main
     Label6.TabIndex = 3
     Label6.Text = "Parti dalla numero"
     '
-    'Label4
+    'Label5
     '
-    Label4.Dock = System.Windows.Forms.DockStyle.Bottom
-    Label4.Location = New System.Drawing.Point(3, 63)
-    Label4.Name = "Label5"
-    Label4.Size = New System.Drawing.Size(618, 40)
-    Label4.TabIndex = 2
-    Label4.Text = resources.GetString("Label5.Text")
+    Label5.Dock = System.Windows.Forms.DockStyle.Bottom
+    Label5.Location = New System.Drawing.Point(3, 63)
+    Label5.Name = "Label5"
+    Label5.Size = New System.Drawing.Size(618, 40)
+    Label5.TabIndex = 2
+    Label5.Text = resources.GetString("Label5.Text")
     '
     'Label3
     '
@@ -155,15 +155,15 @@ Partial Class Form_Main
     Me.TrackBar_opacity.TickFrequency = 20
     Me.TrackBar_opacity.Value = 100
     '
-    'GroupBox2
+    'GroupBox1
     '
-    GroupBox2.Controls.Add(Me.Label_Contatore)
-    GroupBox2.Location = New System.Drawing.Point(104, 150)
-    GroupBox2.Name = "GroupBox1"
-    GroupBox2.Size = New System.Drawing.Size(229, 73)
-    GroupBox2.TabIndex = 13
-    GroupBox2.TabStop = False
-    GroupBox2.Text = "Contatore"
+    GroupBox1.Controls.Add(Me.Label_Contatore)
+    GroupBox1.Location = New System.Drawing.Point(104, 150)
+    GroupBox1.Name = "GroupBox1"
+    GroupBox1.Size = New System.Drawing.Size(229, 73)
+    GroupBox1.TabIndex = 13
+    GroupBox1.TabStop = False
+    GroupBox1.Text = "Contatore"
     '
     'Label_Contatore
     '
@@ -235,7 +235,7 @@ Partial Class Form_Main
     '
     'TabPage1
     '
-    Me.TabPage1.Controls.Add(Label5)
+    Me.TabPage1.Controls.Add(Label1)
     Me.TabPage1.Controls.Add(Me.Label_Destinazione)
     Me.TabPage1.Controls.Add(Me.Label2)
     Me.TabPage1.Controls.Add(Me.Btn_Sfoglia)
@@ -266,7 +266,7 @@ Partial Class Form_Main
     'TabPage2
     '
     Me.TabPage2.Controls.Add(Me.Btn_ScopriTAGs)
-    Me.TabPage2.Controls.Add(Label1)
+    Me.TabPage2.Controls.Add(Label4)
     Me.TabPage2.Controls.Add(Me.TXT_NomeCartella)
     Me.TabPage2.Location = New System.Drawing.Point(4, 22)
     Me.TabPage2.Name = "TabPage2"
@@ -302,7 +302,7 @@ Partial Class Form_Main
     Me.TabPage3.Controls.Add(Me.Numeric_StartDir)
     Me.TabPage3.Controls.Add(Label8)
     Me.TabPage3.Controls.Add(Label6)
-    Me.TabPage3.Controls.Add(Label4)
+    Me.TabPage3.Controls.Add(Label5)
     Me.TabPage3.Location = New System.Drawing.Point(4, 22)
     Me.TabPage3.Name = "TabPage3"
     Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -407,7 +407,7 @@ Partial Class Form_Main
     Me.Controls.Add(Me.Label7)
     Me.Controls.Add(Me.Label9)
     Me.Controls.Add(Me.Btn_Stop)
-    Me.Controls.Add(GroupBox2)
+    Me.Controls.Add(GroupBox1)
     Me.Controls.Add(Me.TabControl1)
     Me.Controls.Add(GroupBox3)
     Me.Controls.Add(Me.LinkLabel2)
@@ -420,7 +420,7 @@ Partial Class Form_Main
     GroupBox3.ResumeLayout(False)
     GroupBox3.PerformLayout()
     CType(Me.TrackBar_opacity, System.ComponentModel.ISupportInitialize).EndInit()
-    GroupBox2.ResumeLayout(False)
+    GroupBox1.ResumeLayout(False)
     Me.TabControl1.ResumeLayout(False)
     Me.TabPage1.ResumeLayout(False)
     Me.TabPage1.PerformLayout()
